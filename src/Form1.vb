@@ -130,13 +130,14 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Returns True only on an echo reply from 8.8.8.8. A network that blocks ping counts as not
+    ''' Returns True only on an echo reply from the host named in the environment variable
+    ''' SPI_PING_HOST, or from 8.8.8.8 when it is unset. A network that blocks ping counts as not
     ''' connected, and any exception gives False.
     ''' </summary>
     Public Function CheckInternetConnection() As Boolean
         Try
             Dim ping As New Ping()
-            Dim reply As PingReply = ping.Send("8.8.8.8")
+            Dim reply As PingReply = ping.Send(If(Environment.GetEnvironmentVariable("SPI_PING_HOST"), "8.8.8.8"))
             Return reply.Status = IPStatus.Success
         Catch ex As Exception
             Return False
