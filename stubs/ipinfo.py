@@ -24,14 +24,13 @@ def fields_of(address):
 class Handler(BaseHTTPRequestHandler):
     def do_GET(self):
         caller = self.client_address[0]
-        flag = re.fullmatch(r"/flags/x/([a-z]{2})\.gif", self.path)
-        found = fields_of(caller)
+        flag = re.fullmatch(r"/flags/x/([a-z]{2}\.gif)", self.path)
         if self.path == "/ip":
             self.answer(caller.encode() + b"\n", "text/plain; charset=utf-8")
-        elif self.path[1:] in FIELDS and found is not None:
+        elif self.path[1:] in FIELDS and (found := fields_of(caller)) is not None:
             self.answer(found[self.path[1:]].encode() + b"\n", "text/plain; charset=utf-8")
-        elif flag and os.path.exists(FLAGS + flag.group(1) + ".gif"):
-            with open(FLAGS + flag.group(1) + ".gif", "rb") as image:
+        elif flag and os.path.exists(FLAGS + flag.group(1)):
+            with open(FLAGS + flag.group(1), "rb") as image:
                 self.answer(image.read(), "image/gif")
         else:
             self.send_error(404)

@@ -103,7 +103,7 @@ Public Class Form1Tests
         form = OpenForm()
         StandInAnswers("Shelbyville", "Kentucky", "CA", "38.2120,-85.2236", "AS64503 Other Net", "America/Toronto")
         Dim cleared = OnUi(Function()
-                               Raise(form.LinkLabel8, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel8.Links(0)))
+                               Click(form.LinkLabel8)
                                Return Values().Concat({form.lblocalip.Text, form.lbgateway.Text}).All(Function(text) text = "")
                            End Function)
         Assert.True(cleared)
