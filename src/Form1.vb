@@ -20,15 +20,17 @@ Public Class Form1
 
     Private flagurl As String
     Private downloadThread As Thread
+    Private updateThread As Thread
 
     Public Sub CheckForUpdatesAsync()
-        Dim updateThread As New Thread(AddressOf CheckForUpdates)
+        updateThread = New Thread(AddressOf CheckForUpdates)
         updateThread.Start()
     End Sub
 
     ''' <summary>
     ''' Runs on the thread started by CheckForUpdatesAsync, so label changes go through Me.Invoke.
-    ''' That thread is not a background thread, so the process stays alive until this check returns.
+    ''' That thread is not a background thread, so the process stays alive until this check returns
+    ''' or Form1_FormClosing aborts it.
     ''' </summary>
     Private Sub CheckForUpdates()
         Try
@@ -52,6 +54,8 @@ Public Class Form1
             Else
                 Me.Invoke(Sub() lbcekupdate.Text = ("You are using the latest version."))
             End If
+        Catch ex As ThreadAbortException
+            ' Form1_FormClosing aborted the check; the form is closing, so there is nothing to show.
         Catch ex As Exception
             ' Any failure, whether from the FTP request or from parsing a version, ends up here,
             ' and its message replaces the update text.
@@ -99,15 +103,16 @@ Public Class Form1
     Private Function DownloadImage(ByVal url As String) As Image
         Using wc As New WebClient()
             Dim data As Byte() = wc.DownloadData(url)
-            Using mem As New MemoryStream(data)
-                Return Image.FromStream(mem)
-            End Using
+            ' The stream is left open, since the image reads from it for as long as it is shown.
+            Dim mem As New MemoryStream(data)
+            Return Image.FromStream(mem)
         End Using
     End Function
 
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim updateThread As New Thread(AddressOf CheckForUpdates)
-        updateThread.Abort()
+        ' The update check's own Yes answer closes the form through Application.Exit, and that
+        ' thread is left to finish.
+        If updateThread IsNot Thread.CurrentThread Then updateThread.Abort()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -173,6 +178,7 @@ Public Class Form1
             ' both processes waiting on each other.
             Dim output As String = process.StandardOutput.ReadToEnd()
             process.WaitForExit()
+            process.Dispose()
 
             Dim regex As New Regex("0\.0\.0\.0\s+\d+\.\d+\.\d+\.\d+\s+(\d+\.\d+\.\d+\.\d+)")
             Dim match As Match = regex.Match(output)
@@ -189,7 +195,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Runs on a worker thread, and every control change goes through Me.Invoke. On success it
-    ''' hides the spinners and re-enables the links that the refresh handler disabled.
+    ''' hides the spinners and re-enables the links that the refresh handler disabled; on failure it
+    ''' gives back only the control box and the refresh link.
     ''' </summary>
     Private Sub GetIpInfo()
 
@@ -240,7 +247,8 @@ Public Class Form1
                           LinkLabel11.Enabled = True
                           LinkLabel12.Enabled = True
                           ' The designer starts the form without a control box. It comes back only
-                          ' after the data is shown here, or when the update check fails.
+                          ' after the data is shown here, or when this lookup or the update check
+                          ' fails.
                           ControlBox = True
                           ' This runs inside the Invoke delegate, so an exception from the flag
                           ' download comes back through Invoke to the Catch below. The name lookup
@@ -462,7 +470,13 @@ Public Class Form1
                       End Sub)
 
         Catch ex As Exception
-
+            ' A form closed meanwhile has nothing to give back.
+            If Not IsDisposed Then
+                Me.Invoke(Sub()
+                              ControlBox = True
+                              LinkLabel8.Enabled = True
+                          End Sub)
+            End If
         End Try
     End Sub
 
@@ -496,7 +510,8 @@ Public Class Form1
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         ' Clears every value, shows the spinners, and disables the control box and all copy links,
-        ' this one included. GetIpInfo turns them back on only when it succeeds.
+        ' this one included. GetIpInfo turns them all back on when it succeeds, and the control box
+        ' and this link when it fails.
         Dim thread As New Thread(AddressOf Me.GetIpInfo)
         lbip.Text = ""
         lbcity.Text = ""

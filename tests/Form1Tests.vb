@@ -109,6 +109,11 @@ Public Class Form1Tests
         Assert.True(cleared)
         WaitFor(Function() Not form.PictureBox1.Visible)
         Assert.Equal({"127.0.0.1", "Shelbyville", "Kentucky", "Canada", "38.2120,-85.2236", "AS64503 Other Net", "America/Toronto"}, Values())
+        ' A refresh that gets no answer gives back the refresh link and the control box.
+        StandInAnswers()
+        Click(form.LinkLabel8)
+        WaitFor(Function() form.LinkLabel8.Enabled)
+        Assert.True(OnUi(Function() form.ControlBox))
     End Sub
 
     <Fact>
@@ -118,19 +123,15 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub UpdateCheckErrorsReplaceTheTextAndBringBackTheControlBox()
-        ' With no row for 127.0.0.1 the lookup fails and leaves the control box off.
-        StandInAnswers()
+    Public Sub UpdateCheckErrorsReplaceTheText()
         File.WriteAllText(VersionFile, "13" & vbLf)
-        form = OpenForm(lookupFails:=True)
+        form = OpenForm()
         Assert.Equal(Assert.ThrowsAny(Of ArgumentException)(Function() New Version("13")).Message, OnUi(Function() form.lbcekupdate.Text))
-        Assert.True(OnUi(Function() form.ControlBox))
         OnUi(Sub() form.Dispose())
 
         File.Delete(VersionFile)
-        form = OpenForm(lookupFails:=True)
+        form = OpenForm()
         Assert.Contains("550", OnUi(Function() form.lbcekupdate.Text))
-        Assert.True(OnUi(Function() form.ControlBox))
     End Sub
 
     <Fact>
