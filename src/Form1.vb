@@ -91,9 +91,9 @@ Public Class Form1
     ''' and CheckForUpdates then shows that message.
     ''' </summary>
     Private Function IsNewVersion(currentVersion As String, latestVersion As String) As Boolean
-        Dim current As Version = New Version(latestVersion)
-        Dim latest As Version = New Version(currentVersion)
-        Return current.CompareTo(latest) > 0
+        Dim latest As Version = New Version(latestVersion)
+        Dim current As Version = New Version(currentVersion)
+        Return latest.CompareTo(current) > 0
     End Function
 
     ''' <summary>
@@ -156,11 +156,11 @@ Public Class Form1
     ''' </summary>
     Public Sub getlocalip()
         Dim strHostName As String = Dns.GetHostName()
-        Dim iphe As IPAddress() = Dns.GetHostAddresses(strHostName)
+        Dim addresses As IPAddress() = Dns.GetHostAddresses(strHostName)
 
-        For Each ipheal As IPAddress In iphe
-            If ipheal.AddressFamily = AddressFamily.InterNetwork Then
-                lblocalip.Text = ipheal.ToString()
+        For Each address As IPAddress In addresses
+            If address.AddressFamily = AddressFamily.InterNetwork Then
+                lblocalip.Text = address.ToString()
                 Exit For
             End If
         Next
