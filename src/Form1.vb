@@ -38,7 +38,7 @@ Public Class Form1
             ' GetLatestVersionFromFtp returns Nothing for an empty file, and that case reports the
             ' current version as the latest.
             If latestVersion IsNot Nothing AndAlso IsNewVersion(CurrentVersion, latestVersion) Then
-                Dim result = MessageBox.Show($"Version {latestVersion.ToString()} is available for download." & vbCrLf & "Would you like to download it?", "Update Available", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                Dim result = MessageBox.Show($"Version {latestVersion} is available for download." & vbCrLf & "Would you like to download it?", "Update Available", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = DialogResult.Yes Then
                     ' Yes opens the download address in the default browser and then closes the
                     ' application.
@@ -47,19 +47,19 @@ Public Class Form1
                 Else
                     ' No keeps the offer on the form: the text names the version, and LinkLabel13
                     ' opens the same download address.
-                    Me.Invoke(Sub() lbcekupdate.Text = ($"Version {latestVersion} is available."))
+                    Me.Invoke(Sub() lbcekupdate.Text = $"Version {latestVersion} is available.")
                     Me.Invoke(Sub() lbcekupdate.Enabled = True)
                     Me.Invoke(Sub() LinkLabel13.Visible = True)
                 End If
             Else
-                Me.Invoke(Sub() lbcekupdate.Text = ("You are using the latest version."))
+                Me.Invoke(Sub() lbcekupdate.Text = "You are using the latest version.")
             End If
         Catch ex As ThreadAbortException
             ' Form1_FormClosing aborted the check; the form is closing, so there is nothing to show.
         Catch ex As Exception
             ' Any failure, whether from the FTP request or from parsing a version, ends up here,
             ' and its message replaces the update text.
-            Me.Invoke(Sub() lbcekupdate.Text = (ex.Message))
+            Me.Invoke(Sub() lbcekupdate.Text = ex.Message)
             Me.Invoke(Sub()
                           ControlBox = True
                           ShowIcon = True
@@ -217,13 +217,13 @@ Public Class Form1
             End With
             ' Put the IP data into the UI.
             Me.Invoke(Sub()
-                          lbip.Text = ip.ToString()
-                          lbcity.Text = city.ToString()
-                          lbregion.Text = region.ToString()
-                          lbcountry.Text = country.ToString()
-                          lblocation.Text = loc.ToString()
-                          lbprovider.Text = org.ToString()
-                          lbtimezone.Text = timezone.ToString()
+                          lbip.Text = ip
+                          lbcity.Text = city
+                          lbregion.Text = region
+                          lbcountry.Text = country
+                          lblocation.Text = loc
+                          lbprovider.Text = org
+                          lbtimezone.Text = timezone
                           ' getlocalip sets labels directly, so it has to run here on the UI
                           ' thread rather than on the worker.
                           getlocalip()
@@ -459,13 +459,12 @@ Public Class Form1
                           countries.Add("YE", "Yemen")
                           countries.Add("ZM", "Zambia")
                           countries.Add("ZW", "Zimbabwe")
-                          Dim code As String = country.ToString()
                           ' The lookup is case-sensitive against the upper-case keys, and a code
                           ' that is not listed is shown as received.
-                          If countries.ContainsKey(code) Then
-                              lbcountry.Text = countries(code).ToString()
+                          If countries.ContainsKey(country) Then
+                              lbcountry.Text = countries(country).ToString()
                           Else
-                              lbcountry.Text = code
+                              lbcountry.Text = country
                           End If
                       End Sub)
 
